@@ -212,12 +212,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This returns the text after the last backslash, so "C:\x\a.swf" gives "a.swf". Text with no
-    ''' backslash is returned unchanged.
+    ''' This returns the text after the last "\" or "/", so "C:\x\a.swf" and "/x/a.swf" give "a.swf".
+    ''' Text with neither separator is returned unchanged.
     ''' </summary>
     Public Function GetLastNode(ByVal Line As String)
         Dim strcount As Integer
-        Dim loc As Int16 = Line.LastIndexOf("\")
+        Dim loc As Int16 = Line.LastIndexOfAny(New Char() {"\"c, "/"c})
         If loc <> -1 Then
             strcount = Line.Length
             strcount = strcount - (loc + 1)
