@@ -512,7 +512,8 @@ Partial Public Class Form1
             Next
             strb.AppendLine("")
             ' If an exception occurs, the message box is shown and the function returns Nothing.
-            ConvertVKP = strb.ToString
+            ' AppendLine ends lines with the platform's newline; patches keep CR LF.
+            ConvertVKP = strb.Replace(Environment.NewLine, vbCrLf).ToString
         Catch ex As Exception
             MessageBox.Show("error")
         End Try

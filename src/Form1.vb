@@ -322,8 +322,8 @@ Partial Public Class Form1
 
 
             ' The reversed patch comes first, followed by the whole original patch as comments
-            ' under a marker line.
-            txtCurrent.Text = comments.ToString & vbCrLf & ";Orginal Patch" & vbCrLf & final.ToString
+            ' under a marker line. AppendLine's platform newline is turned into the patches' CR LF.
+            txtCurrent.Text = comments.Replace(Environment.NewLine, vbCrLf).ToString & vbCrLf & ";Orginal Patch" & vbCrLf & final.Replace(Environment.NewLine, vbCrLf).ToString
             logit("reversing current patch")
         Catch ex As Exception
             MessageBox.Show("error")
