@@ -58,11 +58,13 @@ Public Class JobTests
         Dim folder As String = NewFolder()
         WriteVkp(folder, "a.vkp", "+100", "10: AA BB ;first")
         WriteVkp(folder, "b.vkp", ";second", "20: CC DD")
+        Dim outputs As New Dictionary(Of String, String) From {
+            {"a.vkp", ";a.vkp" & vbCrLf & "110: AA BB ;first" & vbCrLf & vbCrLf},
+            {"b.vkp", ";b.vkp" & vbCrLf & ";second" & vbCrLf & "20: CC DD" & vbCrLf & vbCrLf}}
         Dim form As Form1 = Start("vkppath", folder, "optvkppatchname", "True")
         form.ButTickAall.PerformClick()
         form.ButVKPCompile.PerformClick()
-        Assert.Equal(";a.vkp" & vbCrLf & "110: AA BB ;first" & vbCrLf & vbCrLf &
-                     ";b.vkp" & vbCrLf & ";second" & vbCrLf & "20: CC DD" & vbCrLf & vbCrLf, form.txtAll.Text)
+        Assert.Equal(String.Concat(form.LBox.Items.Cast(Of String)().Select(Function(name) outputs(name))), form.txtAll.Text)
     End Sub
 
     <Fact>
