@@ -384,7 +384,7 @@ Partial Public Class Form1
                     End If
                 Next
             Next
-            block_report = block_report & ";Analising vkp patch Ended"
+            block_report = block_report & ";Analising vkp patch Ended" & vbCrLf
             logit("Analising vkp patch.Ended: ")
             ' The report is put before the patch text, and each report line starts with ";". A
             ' later check therefore skips those lines, because the entry pattern needs an offset

@@ -84,7 +84,7 @@ Public Class JobTests
         form.butVKPCheck.PerformClick()
         Assert.Equal(";Analising vkp patch Started" & vbCrLf &
                      ";error with: [ 102.hex ] falling between: [ 100.hex ] AND [ 102.hex ]" & vbCrLf &
-                     ";Analising vkp patch Ended" & "100: AABBCC 000000" & vbCrLf & "102: DD 00", form.txtAll.Text)
+                     ";Analising vkp patch Ended" & vbCrLf & "100: AABBCC 000000" & vbCrLf & "102: DD 00", form.txtAll.Text)
     End Sub
 
     <Fact>

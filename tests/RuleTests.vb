@@ -48,7 +48,7 @@ Public Class RuleTests
         Dim report As String() = {";Analising vkp patch Started",
                                   ";error with: [ 200.hex ] falling between: [ 200.hex ] AND [ 200.hex ]",
                                   ";error with: [ 200.hex ] falling between: [ 200.hex ] AND [ 200.hex ]",
-                                  ";Analising vkp patch Ended100: AABB 0000"}
+                                  ";Analising vkp patch Ended", "100: AABB 0000"}
         Assert.StartsWith(String.Join(vbCrLf, report), form.txtAll.Text)
     End Sub
 
