@@ -235,10 +235,10 @@ Partial Public Class Form1
     End Function
     Public Sub SaveFile(ByVal Path As String, ByVal text As String)
         Try
-            ' FileMode.Create replaces any existing file. StreamWriter writes UTF-8, not the
-            ' Windows-1251 used when reading.
+            ' FileMode.Create replaces any existing file. StreamWriter writes the Windows-1251
+            ' used when reading.
             Dim SaveAs As New FileStream(Path, FileMode.Create, FileAccess.Write, FileShare.Write)
-            Dim sw As New StreamWriter(SaveAs)
+            Dim sw As New StreamWriter(SaveAs, System.Text.Encoding.GetEncoding("windows-1251"))
             sw.Write(text)
             sw.Close()
             SaveAs.Close()

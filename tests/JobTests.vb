@@ -103,9 +103,9 @@ Public Class JobTests
     Public Sub SaveWritesTheBoxToTheChosenFile()
         Dim file As String = Path.Combine(NewFolder(), "all.vkp")
         Dim form As Form1 = Start()
-        form.txtAll.Text = "10: AA BB"
+        form.txtAll.Text = ";Патч альфа" & vbCrLf & "10: AA BB"
         Assert.Equal({"saved as: " & file}, Boxes(Sub() form.SaveFile(file, form.txtAll.Text)))
-        Assert.Equal("10: AA BB", IO.File.ReadAllText(file))
+        Assert.Equal(form.txtAll.Text, form.GetStringFromFile(file))
     End Sub
 
     <Fact>
