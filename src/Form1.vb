@@ -241,10 +241,10 @@ Partial Public Class Form1
                     Exit For
                 End If
             Next
-            ' i is never assigned in this method, so this always reads the first checked item in
-            ' the list.
+            ' The name is that of the patch selected in the list, and none when nothing is
+            ' selected.
             If chkAddPatchName.Checked Then
-                comments.AppendLine(";" & LBox.CheckedItems(i).ToString)
+                comments.AppendLine(";" & LBox.SelectedItem)
             End If
             If chkPlus0.Checked = True And Not i = 0 Then
                 comments.AppendLine("+0")

@@ -41,6 +41,22 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub ReverseIsHeadedWithTheSelectedPatchName()
+        Dim folder As String = NewFolder()
+        WriteVkp(folder, "beta.vkp", "10: AA BB")
+        WriteVkp(folder, "gamma.vkp", "20: CC DD")
+        Dim form As Form1 = Start("vkppath", folder, "optvkppatchname", "True")
+        form.txtCurrent.Text = "10: AA BB"
+        Assert.Empty(Boxes(Sub() form.ButReversePatch.PerformClick()))
+        Assert.StartsWith(";" & vbCrLf & "10: BB AA", form.txtCurrent.Text)
+        form.ButTickAall.PerformClick()
+        form.LBox.SelectedItem = "gamma.vkp"
+        form.LBox.SetItemChecked(form.LBox.SelectedIndex, False)
+        form.ButReversePatch.PerformClick()
+        Assert.StartsWith(";gamma.vkp" & vbCrLf & "20: DD CC", form.txtCurrent.Text)
+    End Sub
+
+    <Fact>
     Public Sub CheckCountsTheWholeFirstFieldAndNoMore()
         Dim form As Form1 = Start()
         form.txtAll.Text = String.Join(vbCrLf, "100: AABB 0000", "102: CC 00", "200: AA 00", "200: BB 00")
