@@ -445,10 +445,9 @@ Partial Public Class Form1
             Dim i1, i2, i3 As Long
             BlockOffsetCalculator = False
             For i = 0 To lines.GetUpperBound(0)
-                ' Only the first "+<digits>" line counts, because of Exit For. The digits are
-                ' later read as hex, and a base written with letters A to F does not match this
-                ' pattern.
-                m = System.Text.RegularExpressions.Regex.Match(lines(i), "\A\+(?<offset>\d+)\s*;*")
+                ' Only the first "+<hex digits>" line counts, because of Exit For. The digits
+                ' are later read as hex.
+                m = System.Text.RegularExpressions.Regex.Match(lines(i), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
                 If m.Success Then
                     BlockOffsetCalculator = True
                     BlockOffsetStart = m.Groups("offset").Value

@@ -231,10 +231,10 @@ Partial Public Class Form1
 
 
             For j As Integer = 0 To vkpline.GetUpperBound(0)
-                ' The first line beginning with "+" followed by decimal digits is taken as the
+                ' The first line beginning with "+" followed by hex digits is taken as the
                 ' base offset. Its digits are later read as hex, and the search stops at the first
                 ' match.
-                Dim m As Match = Regex.Match(vkpline(j), "\A\+(?<offset>\d+)\s*;*")
+                Dim m As Match = Regex.Match(vkpline(j), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
                 If m.Success Then
                     add_epoff = True
                     vkpstring = m.Groups("offset").Value()

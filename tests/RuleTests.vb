@@ -19,6 +19,19 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub AHexBaseWithLettersIsReadWhole()
+        Dim folder As String = NewFolder()
+        Dim delta As String = WriteVkp(folder, "delta.vkp", "+1A0000", "100: AA BB")
+        Dim epsilon As String = WriteVkp(folder, "epsilon.vkp", "+A0000", "200: CC DD")
+        Dim form As Form1 = Start()
+        Drop(form.txtAll, delta, epsilon)
+        Assert.Equal("1A0100: AA BB" & vbCrLf & vbCrLf & "A0200: CC DD" & vbCrLf & vbCrLf, form.txtAll.Text)
+        Drop(form.txtCurrent, delta)
+        form.ButReversePatch.PerformClick()
+        Assert.StartsWith("1A0100: BB AA" & vbCrLf, form.txtCurrent.Text)
+    End Sub
+
+    <Fact>
     Public Sub CombineAppliesEachOption()
         Dim folder As String = NewFolder()
         WriteVkp(folder, "a.vkp", ";c", "", "10: AA BB")
