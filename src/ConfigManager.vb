@@ -78,9 +78,9 @@ Public Class ConfigManager
     ''' Change path of the current section
     ''' </summary>
     Friend Function ChangePath(ByVal Path As String) As Boolean
-        ' Section becomes Nothing when Path matches no node, yet True is still returned.
+        ' Section becomes Nothing when Path matches no node, and False is returned.
         Section = Document.SelectSingleNode(Path)
-        Return True
+        Return Not Section Is Nothing
     End Function
 #Region "Folders"
     Public Function Get_Folders()
@@ -142,13 +142,13 @@ Public Class ConfigManager
 
 #Region "Keys"
     ''' <summary>
-    ''' Matches only "set" elements by their key attribute, and each one must have a key.
+    ''' Matches "set" and "add" elements by their key attribute, and each one must have a key.
     ''' </summary>
     Public Function KeyExists(ByVal Path As String, ByVal KeyName As String) As Boolean
         If Not Path = "" Then Section = Document.SelectSingleNode(Path)
         If Not Section.HasChildNodes Then Return False
         For Each Node As XmlNode In Section.ChildNodes
-            If Node.Name = "set" Then
+            If Node.Name = "set" Or Node.Name = "add" Then
                 If Node.Attributes("key").Value = KeyName Then Return True
             End If
         Next
@@ -276,8 +276,8 @@ Public Class ConfigManager
                 End If
             Next
         Else
-            ' When no "set" element has this key, a new "add" element is appended instead.
-            Dim valueEntry As XmlElement = Document.CreateElement("add")
+            ' When no element has this key, a new "set" element is appended, which GetValue reads.
+            Dim valueEntry As XmlElement = Document.CreateElement("set")
             valueEntry.SetAttribute("key", KeyName)
             valueEntry.SetAttribute("value", Value)
             Section.AppendChild(valueEntry)

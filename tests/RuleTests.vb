@@ -114,12 +114,18 @@ Public Class RuleTests
         config.Open("settings")
         Assert.True(config.SetValue("", "a", "2"))
         Assert.True(config.SetValue("", "b", "3"))
+        Assert.True(config.SetValue("", "b", "4"))
+        Assert.True(config.AddKey("", "k"))
+        Assert.True(config.ChangeKey("", "k", "m"))
+        Assert.Equal({"m"}, config.ListKeys("", New List(Of String)))
+        Assert.True(config.RemoveKey("", "m"))
+        Assert.Equal(0, config.NumKeys(""))
         config.Save()
         config = New ConfigManager(file)
         config.Open("settings")
         Assert.Equal("2", config.GetValue("", "a"))
-        Assert.Null(config.GetValue("", "b"))
-        Assert.Equal({"3"}, config.GetValues("", "b"))
+        Assert.Equal("4", config.GetValue("", "b"))
+        Assert.Equal(2, config.Section.ChildNodes.Count)
     End Sub
 
     <Fact>
