@@ -219,6 +219,12 @@ Module ModMainvb
         Dim mline As String
         ' An empty new path would make String_to_hex return "Error", so no patch is written.
         If Form1.txtCFoldersNewPath.Text = "" Then Exit Sub
+        ' A new path longer than the old one would overwrite the bytes after it, so no patch is
+        ' written for it.
+        If Form1.txtCFoldersOldPath.Text.Length < Form1.txtCFoldersNewPath.Text.Length Then
+            Form1.txtCFoldersVKP.Text = ""
+            Exit Sub
+        End If
         mline = ";" & ChangeFolders.Firmware & vbCrLf
         mline = mline & ";" & ChangeFolders.Fld(CFoldersSel).Name & " >> " & Form1.txtCFoldersNewPath.Text & vbCrLf & vbCrLf
         mline = mline & "+" & ChangeFolders.Offset & vbCrLf

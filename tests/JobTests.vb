@@ -208,6 +208,9 @@ Public Class JobTests
         Dim oldHex As String = "2F007400700061002F0075007300650072002F006D007500730069006300"
         Assert.Equal(";example_fw" & vbCrLf & ";/tpa/user/music >> /tpa/user/mp3" & vbCrLf & vbCrLf & "+44140000" & vbCrLf &
                      "1A2B30: " & oldHex & " " & newHex & vbCrLf & "1A2C40: " & oldHex & " " & newHex & vbCrLf, form.txtCFoldersVKP.Text)
+        form.txtCFoldersNewPath.Text = "/tpa/user/music2"
+        Assert.Contains("New path is longer. This is not supported.", form.txtCFoldersStatus.Text)
+        Assert.Equal("", form.txtCFoldersVKP.Text)
         form.CLBoxCFolders.SelectedIndex = 2
         Assert.Equal("/tpa/user/pictures", form.txtCFoldersDepends.Text)
         Assert.Equal(Color.Red, form.txtCFoldersDepends.BackColor)
