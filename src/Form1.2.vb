@@ -165,8 +165,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LBoxVF_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBoxVF.SelectedIndexChanged
-        ' The selected Flash file is shown in the embedded browser by its full path.
-        WBrowser.Navigate(txtVFPath.Text & "\" & LBoxVF.SelectedItem.ToString())
+        ' The selected Flash file is shown in the embedded browser by its full path. Clearing
+        ' the list leaves nothing selected, and nothing is shown.
+        If Not LBoxVF.SelectedItem Is Nothing Then WBrowser.Navigate(txtVFPath.Text & "\" & LBoxVF.SelectedItem.ToString())
     End Sub
 
 #End Region
