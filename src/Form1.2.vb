@@ -38,12 +38,12 @@ Partial Public Class Form1
 
     Private Sub butConvertHDHex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butConvertHDHex.Click
         Try
-            ' CInt limits each input to what fits an Integer. More than eight hex digits end in
-            ' the error box.
-            Dim add1 As Long = CInt("&H" + txtHDHBaseOffset.Text)
-            Dim add2 As Long = CInt("&H" + txtHDHOffset.Text)
-            ' The sum is taken as a Long so that two large Integer inputs cannot overflow. For
-            ' example, "1000" plus "2A" gives 4096 + 42 = 4138, which is "102A".
+            ' CLng reads each input as a Long, so eight hex digits such as "A0000000" stay
+            ' positive. More than sixteen hex digits end in the error box.
+            Dim add1 As Long = CLng("&H" + txtHDHBaseOffset.Text)
+            Dim add2 As Long = CLng("&H" + txtHDHOffset.Text)
+            ' The sum is taken as a Long. For example, "1000" plus "2A" gives 4096 + 42 = 4138,
+            ' which is "102A".
             Dim final As Long = add1 + add2
             txtHDDBaseOffset.Text = add1
             txtHDDOffset.Text = add2
@@ -356,7 +356,7 @@ Partial Public Class Form1
                         ' Each entry is stored as start, byte length and inclusive end, taken from
                         ' the first hex field. For example, "1A0: AABBCC 000000" gives start
                         ' &H1A0, length 3 and end &H1A2.
-                        mClass.TableAdd(CInt("&H" + s1), s2.Length / 2, CInt("&H" + s1) + (s2.Length / 2) - 1)
+                        mClass.TableAdd(CLng("&H" + s1), s2.Length / 2, CLng("&H" + s1) + (s2.Length / 2) - 1)
                     Else
                         m = System.Text.RegularExpressions.Regex.Match(lines(i), "\As*;\s*(?<comment>.*)")
                         If m.Success Then
@@ -420,8 +420,8 @@ Partial Public Class Form1
             Next
             txtCEPReverse.Text = str
             Dim add1, add2, add3 As ULong
-            add1 = CInt("&H" + str)
-            add2 = CInt("&H" + txtCEPMinus.Text)
+            add1 = CLng("&H" + str)
+            add2 = CLng("&H" + txtCEPMinus.Text)
             ' If the minus value is larger than the reversed address, the result cannot be held in
             ' a ULong and ends in the error box.
             add3 = add1 - add2
@@ -482,8 +482,8 @@ Partial Public Class Form1
                         ' example, base "+100000" and line "1A0: AA 00" give "1001A0: AA 00". The
                         ' "+N" line itself matches neither pattern below and is not written out.
                         If BlockOffsetCalculator Then
-                            i1 = CInt("&H" + BlockOffsetStart)
-                            i2 = CInt("&H" + s1)
+                            i1 = CLng("&H" + BlockOffsetStart)
+                            i2 = CLng("&H" + s1)
                             i3 = i1 + i2
                             If s4.Trim = "" Then
                                 strb.AppendLine(Hex(i3) & ": " & s2 & " " & s3)
@@ -526,13 +526,15 @@ Partial Public Class Form1
         Try
             Dim add1, add2, add3 As ULong
 
-            add1 = CInt("&H" + txtCEPMain.Text)
-            add2 = CInt("&H" + txtCEPMinus.Text)
+            add1 = CLng("&H" + txtCEPMain.Text)
+            add2 = CLng("&H" + txtCEPMinus.Text)
             ' This is the inverse of the VKP calculation: add the offset, then reverse the byte
             ' pairs. "8A8000" plus "200000" gives "AA8000", which reverses to "0080AA". Hex$ drops
-            ' leading zeros, so the "00" pair seen on the other side is not restored.
+            ' leading zeros, so the "00" pair seen on the other side is not restored. An odd count
+            ' of digits gets a "0" in front, so that each byte keeps both its digits.
             add3 = add1 + add2
             txtCEPReverse.Text = Hex$(add3)
+            If txtCEPReverse.Text.Length Mod 2 = 1 Then txtCEPReverse.Text = "0" & txtCEPReverse.Text
 
             strCount = txtCEPReverse.Text.Length / 2
 

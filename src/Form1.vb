@@ -282,8 +282,8 @@ Partial Public Class Form1
                         ' Both values are parsed as hex. For example, base "+2000" and line "10:
                         ' AA BB ;x" give 0x2000 + 0x10 = 0x2010, written as "2010: BB AA ;x".
                         ' Hex() prints uppercase digits with no leading zeros.
-                        hexoff = CInt("&H" & vkpstring)
-                        strhex = CInt("&H" & offset)
+                        hexoff = CLng("&H" & vkpstring)
+                        strhex = CLng("&H" & offset)
 
                         ' With a base offset present, each address is written as an absolute
                         ' value. The "+" line itself matches neither pattern, so it is left out of

@@ -179,6 +179,10 @@ Public Class JobTests
         form.txtHDDBaseOffset.Text = "16"
         form.butConvertHDDEC.PerformClick()
         Assert.Equal({"10", "2A", "58", "3A"}, {form.txtHDHBaseOffset.Text, form.txtHDHOffset.Text, form.txtHDDFinal.Text, form.txtHDHFinal.Text})
+        form.txtHDHBaseOffset.Text = "A0000000"
+        form.txtHDHOffset.Text = "10"
+        Assert.Empty(Boxes(Sub() form.butConvertHDHex.PerformClick()))
+        Assert.Equal({"2684354560", "2684354576", "A0000010"}, {form.txtHDDBaseOffset.Text, form.txtHDDFinal.Text, form.txtHDHFinal.Text})
     End Sub
 
     <Fact>
@@ -193,6 +197,13 @@ Public Class JobTests
         form.butCEntryCalculateMain.PerformClick()
         Assert.Equal("AA8000", form.txtCEPReverse.Text)
         Assert.Equal("0080AA", form.txtCEPStart.Text)
+        form.txtCEPStart.Text = "000000A0"
+        Assert.Empty(Boxes(Sub() form.butCEntryCalculateVKP.PerformClick()))
+        Assert.Equal("9FE00000", form.txtCEPMain.Text)
+        form.txtCEPMain.Text = "E00000"
+        Assert.Empty(Boxes(Sub() form.butCEntryCalculateMain.PerformClick()))
+        Assert.Equal("01000000", form.txtCEPReverse.Text)
+        Assert.Equal("00000001", form.txtCEPStart.Text)
     End Sub
 
     <Fact>

@@ -23,12 +23,16 @@ Public Class RuleTests
         Dim folder As String = NewFolder()
         Dim delta As String = WriteVkp(folder, "delta.vkp", "+1A0000", "100: AA BB")
         Dim epsilon As String = WriteVkp(folder, "epsilon.vkp", "+A0000", "200: CC DD")
+        Dim zeta As String = WriteVkp(folder, "zeta.vkp", "+A0000000", "100: AA BB")
         Dim form As Form1 = Start()
-        Drop(form.txtAll, delta, epsilon)
-        Assert.Equal("1A0100: AA BB" & vbCrLf & vbCrLf & "A0200: CC DD" & vbCrLf & vbCrLf, form.txtAll.Text)
+        Assert.Empty(Boxes(Sub() Drop(form.txtAll, delta, epsilon, zeta)))
+        Assert.Equal("1A0100: AA BB" & vbCrLf & vbCrLf & "A0200: CC DD" & vbCrLf & vbCrLf & "A0000100: AA BB" & vbCrLf & vbCrLf, form.txtAll.Text)
         Drop(form.txtCurrent, delta)
         form.ButReversePatch.PerformClick()
         Assert.StartsWith("1A0100: BB AA" & vbCrLf, form.txtCurrent.Text)
+        Drop(form.txtCurrent, zeta)
+        Assert.Empty(Boxes(Sub() form.ButReversePatch.PerformClick()))
+        Assert.StartsWith("A0000100: BB AA" & vbCrLf, form.txtCurrent.Text)
     End Sub
 
     <Fact>
@@ -72,11 +76,12 @@ Public Class RuleTests
     <Fact>
     Public Sub CheckCountsTheWholeFirstFieldAndNoMore()
         Dim form As Form1 = Start()
-        form.txtAll.Text = String.Join(vbCrLf, "100: AABB 0000", "102: CC 00", "200: AA 00", "200: BB 00")
-        form.butVKPCheck.PerformClick()
+        form.txtAll.Text = String.Join(vbCrLf, "100: AABB 0000", "102: CC 00", "200: AA 00", "200: BB 00", "A0000000: AABB 0000", "A0000001: CC 00")
+        Assert.Empty(Boxes(Sub() form.butVKPCheck.PerformClick()))
         Dim report As String() = {";Analising vkp patch Started",
                                   ";error with: [ 200.hex ] falling between: [ 200.hex ] AND [ 200.hex ]",
                                   ";error with: [ 200.hex ] falling between: [ 200.hex ] AND [ 200.hex ]",
+                                  ";error with: [ A0000001.hex ] falling between: [ A0000000.hex ] AND [ A0000001.hex ]",
                                   ";Analising vkp patch Ended", "100: AABB 0000"}
         Assert.StartsWith(String.Join(vbCrLf, report), form.txtAll.Text)
     End Sub
