@@ -441,13 +441,13 @@ Partial Public Class Form1
             Dim strb As New StringBuilder()
             Dim test As String = GetStringFromFile(file_path)
             Dim lines() As String
-            ' Lines are split on CR LF only, so a file using bare LF arrives as a single line.
-            lines = Split(test, vbCrLf)
+            ' Lines are split on CR LF or on a bare LF.
+            lines = Split(test.Replace(vbCrLf, vbLf), vbLf)
             Dim i1, i2, i3 As Long
             BlockOffsetCalculator = False
             For i = 0 To lines.GetUpperBound(0)
-                ' Only the first "+<hex digits>" line counts, because of Exit For. The digits
-                ' are later read as hex.
+                ' The first "+<hex digits>" line gives the starting base, because of Exit For. The
+                ' digits are later read as hex, and a later "+" line replaces the base below it.
                 m = System.Text.RegularExpressions.Regex.Match(lines(i), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
                 If m.Success Then
                     BlockOffsetCalculator = True
@@ -499,7 +499,9 @@ Partial Public Class Form1
                         End If
                     Else
                         ' A line that is neither blank, nor an entry, nor a comment is dropped
-                        ' from the output.
+                        ' from the output. A "+N" line sets the base for the entries below it.
+                        m = System.Text.RegularExpressions.Regex.Match(lines(i), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
+                        If m.Success Then BlockOffsetStart = m.Groups("offset").Value
                         m = System.Text.RegularExpressions.Regex.Match(lines(i), "\A\s*;\s*(?<comment>.*)")
                         If m.Success Then
                             If chkRemoveComments.Checked Then

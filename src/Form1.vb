@@ -190,13 +190,13 @@ Partial Public Class Form1
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 file = (e.Data.GetData(DataFormats.FileDrop))
                 logit("combining started: ")
-                ' i counts every dropped file, including rejected ones. If the first dropped file
-                ' is not a vkp, the first accepted file is still converted with remove_epOff True.
+                ' Every accepted file after the first one is converted with remove_epOff True;
+                ' rejected files do not count.
                 For i = 0 To file.GetUpperBound(0)
                     ' This is a case-sensitive suffix check with no dot, so "x.VKP" is rejected
                     ' and any name ending in "vkp" is accepted.
                     If file(i).EndsWith("vkp") Then
-                        If Not i = 0 Then
+                        If sb.Length <> 0 Then
                             remove_epOff = True
                         End If
                         sb.Append(ConvertVKP(file(i), "", remove_epOff))
@@ -225,15 +225,15 @@ Partial Public Class Form1
         comments = New StringBuilder
         Dim vkpline() As String
         Try
-            vkpline = Split(txtCurrent.Text, vbNewLine)
+            vkpline = Split(txtCurrent.Text.Replace(vbCrLf, vbLf), vbLf)
 
             Dim add_epoff As Boolean = False
 
 
             For j As Integer = 0 To vkpline.GetUpperBound(0)
                 ' The first line beginning with "+" followed by hex digits is taken as the
-                ' base offset. Its digits are later read as hex, and the search stops at the first
-                ' match.
+                ' base offset. Its digits are later read as hex, and a later "+" line replaces it
+                ' for the lines below.
                 Dim m As Match = Regex.Match(vkpline(j), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
                 If m.Success Then
                     add_epoff = True
@@ -306,8 +306,10 @@ Partial Public Class Form1
 
                 Else
                     ' Lines that are neither patch lines, comments nor blank, including the "+"
-                    ' offset line, are not copied to the reversed output.
-                    m = Regex.Match(vkpline(j), "\As*;\s*(?<comment>.*)")
+                    ' offset line, are not copied to the reversed output. A "+" line sets the base.
+                    m = Regex.Match(vkpline(j), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
+                    If m.Success Then vkpstring = m.Groups("offset").Value
+                    m = Regex.Match(vkpline(j), "\A\s*;\s*(?<comment>.*)")
                     If m.Success Then
                         If chkRemoveComments.Checked Then
                             Continue For

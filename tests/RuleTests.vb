@@ -8,10 +8,12 @@ Public Class RuleTests
     Public Sub CombineRewritesOffsetsOnlyUnderABase()
         Dim folder As String = NewFolder()
         WriteVkp(folder, "a.vkp", "10: AA BB", "  ; note", "", "not a patch line", "20:CC DD;c")
-        WriteVkp(folder, "b.vkp", "+100 ;base", "10: AA BB", "+200")
+        WriteVkp(folder, "b.vkp", "+100 ;base", "10: AA BB", "+200", "10: CC DD")
+        IO.File.WriteAllText(Path.Combine(folder, "c.vkp"), "10: AA BB" & vbLf & "20: CC DD")
         Dim outputs As New Dictionary(Of String, String) From {
             {"a.vkp", String.Join(vbCrLf, "10: AA BB", ";note", "", "20: CC DD ;c", "", "")},
-            {"b.vkp", String.Join(vbCrLf, "110: AA BB", "", "")}}
+            {"b.vkp", String.Join(vbCrLf, "110: AA BB", "210: CC DD", "", "")},
+            {"c.vkp", String.Join(vbCrLf, "10: AA BB", "20: CC DD", "", "")}}
         Dim form As Form1 = Start("vkppath", folder)
         form.ButTickAall.PerformClick()
         form.ButVKPCompile.PerformClick()
@@ -55,6 +57,12 @@ Public Class RuleTests
         form.ButReversePatch.PerformClick()
         Assert.Equal("10: BB AA" & vbCrLf & ";c" & vbCrLf & vbCrLf & vbCrLf & vbCrLf & ";Orginal Patch" & vbCrLf &
                      ";10: AA BB" & vbCrLf & ";; c" & vbCrLf & ";" & vbCrLf & ";+X" & vbCrLf, form.txtCurrent.Text)
+        form.txtCurrent.Text = "10: AA BB" & vbLf & "20: CC DD"
+        form.ButReversePatch.PerformClick()
+        Assert.StartsWith("10: BB AA" & vbCrLf & "20: DD CC" & vbCrLf, form.txtCurrent.Text)
+        form.txtCurrent.Text = "+100" & vbCrLf & "10: AA BB" & vbCrLf & "+200" & vbCrLf & "10: CC DD"
+        form.ButReversePatch.PerformClick()
+        Assert.StartsWith("110: BB AA" & vbCrLf & "210: DD CC" & vbCrLf, form.txtCurrent.Text)
     End Sub
 
     <Fact>
