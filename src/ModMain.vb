@@ -1,7 +1,7 @@
 Imports System.Text
 Imports System.IO
 
-Module ModMainvb
+Module ModMain
     Public Const MoveFolderPath As String = "\move.folders"
     Public Const ConfigPath As String = "\data\config.xml"
     Public CFoldersSel As Integer
