@@ -72,7 +72,7 @@ Partial Public Class Form1
 #Region "Change Folders"
     Public Sub Change_Folder_Fill_Cmbo()
         Dim str() As String
-        str = Directory.GetFiles(AppPath() & "\move.folders", "*.xml")
+        str = Directory.GetFiles(AppPath() & MoveFolderPath, "*.xml")
 
         cmbFW.Items.Clear()
         If Not str Is Nothing Then
@@ -103,8 +103,8 @@ Partial Public Class Form1
         txtCFoldersComments.Text = ""
         txtCFoldersDepends.Text = ""
         ' The sender is cmbFW, so its text is the XML file name chosen in the combo.
-        Dim x As String = AppPath() & "\move.folders" & "\" & sender.text()
-        CFoldersFile = New ConfigManager(x)
+        Dim definition_file As String = AppPath() & MoveFolderPath & "\" & sender.text()
+        CFoldersFile = New ConfigManager(definition_file)
         CFoldersFile.Open("move.folder")
         CFoldersFile.Get_Folders()
         For i As Integer = 0 To ChangeFolders.Fld.Count - 1
@@ -218,7 +218,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Function GetLastNode(ByVal Line As String)
         Dim strcount As Integer
-        Dim loc As Int16 = Line.LastIndexOfAny(New Char() {"\"c, "/"c})
+        Dim loc As Integer = Line.LastIndexOfAny(New Char() {"\"c, "/"c})
         If loc <> -1 Then
             strcount = Line.Length
             strcount = strcount - (loc + 1)
@@ -231,8 +231,7 @@ Partial Public Class Form1
 
     Public Function GetStringFromFile(ByVal Path As String) As String
         ' Patch files are read as Windows-1251 so that Cyrillic comments keep their characters.
-        Dim s As String = My.Computer.FileSystem.ReadAllText(Path, System.Text.Encoding.GetEncoding("windows-1251"))
-        Return s
+        Return My.Computer.FileSystem.ReadAllText(Path, System.Text.Encoding.GetEncoding("windows-1251"))
     End Function
     Public Sub SaveFile(ByVal Path As String, ByVal text As String)
         Try
@@ -285,8 +284,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         logit("vkp combiner session start " & Now.ToShortDateString)
-        Dim p As String = AppPath() & "\data\config.xml"
-        configF = New ConfigManager(p)
+        Dim config_file As String = AppPath() & ConfigPath
+        configF = New ConfigManager(config_file)
         configF.Open("settings")
         logit("opened. config file")
         FillVKPListBox(False)
@@ -336,9 +335,9 @@ Partial Public Class Form1
 
 
     Private Sub butVKPCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butVKPCheck.Click
-        Dim mClass As New ClassCheckTable
+        Dim entries As New ClassCheckTable
         Dim block_report As String
-        Dim s3 As String, s4 As String, s2 As String, s1 As String
+        Dim offset As String, hex1 As String
         Dim i As Integer
         Dim m As Match
         Dim lines() As String
@@ -349,14 +348,12 @@ Partial Public Class Form1
                 Else
                     m = System.Text.RegularExpressions.Regex.Match(lines(i), "\A\s*(?<offset>\w+):\s*(?<hex1>\w+)\s+(?<hex2>\w+)\s*;*(?<comment>.*)")
                     If m.Success Then
-                        s1 = m.Groups("offset").Value
-                        s2 = m.Groups("hex1").Value
-                        s3 = m.Groups("hex2").Value
-                        s4 = m.Groups("comment").Value
+                        offset = m.Groups("offset").Value
+                        hex1 = m.Groups("hex1").Value
                         ' Each entry is stored as start, byte length and inclusive end, taken from
                         ' the first hex field. For example, "1A0: AABBCC 000000" gives start
                         ' &H1A0, length 3 and end &H1A2.
-                        mClass.TableAdd(CLng("&H" + s1), s2.Length / 2, CLng("&H" + s1) + (s2.Length / 2) - 1)
+                        entries.TableAdd(CLng("&H" + offset), hex1.Length / 2, CLng("&H" + offset) + (hex1.Length / 2) - 1)
                     Else
                         m = System.Text.RegularExpressions.Regex.Match(lines(i), "\As*;\s*(?<comment>.*)")
                         If m.Success Then
@@ -366,21 +363,20 @@ Partial Public Class Form1
             Next
             Dim j, k As Integer
             Dim intstart, intend, introw As ULong
-            Dim overlaping As List(Of String) = New List(Of String)
             block_report = block_report & ";Analising vkp patch Started" & vbCrLf
             logit("Analising vkp patch.Started: ")
             ' Every ordered pair is compared, but only the start of j is tested against k's range.
             ' A pair whose ranges cover each other's starts, such as two entries at the same
             ' offset, is reported twice.
-            For j = 0 To mClass.TableCount - 1
-                For k = 0 To mClass.TableCount - 1
+            For j = 0 To entries.TableCount - 1
+                For k = 0 To entries.TableCount - 1
                     If j <> k Then
-                        intstart = mClass(k).Offset_Start
-                        intend = mClass(k).Offset_End
-                        introw = mClass(j).Offset_Start
+                        intstart = entries(k).Offset_Start
+                        intend = entries(k).Offset_End
+                        introw = entries(j).Offset_Start
                         If introw >= intstart And introw <= intend Then
-                            block_report = block_report & ";error with: " & "[ " & Hex(mClass(j).Offset_Start) & ".hex ]" & " falling between: " & "[ " & Hex(mClass(k).Offset_Start) & ".hex ]" & " AND " & "[ " & Hex(mClass(k).Offset_End) & ".hex ]" & vbCrLf
-                            logit("overlapping @ " & Hex(mClass(j).Offset_Start) & ".hex ]" & " falling between: " & "[ " & Hex(mClass(k).Offset_Start) & ".hex ]" & " AND " & "[ " & Hex(mClass(k).Offset_End) & ".hex ]")
+                            block_report = block_report & ";error with: " & "[ " & Hex(entries(j).Offset_Start) & ".hex ]" & " falling between: " & "[ " & Hex(entries(k).Offset_Start) & ".hex ]" & " AND " & "[ " & Hex(entries(k).Offset_End) & ".hex ]" & vbCrLf
+                            logit("overlapping @ " & Hex(entries(j).Offset_Start) & ".hex ]" & " falling between: " & "[ " & Hex(entries(k).Offset_Start) & ".hex ]" & " AND " & "[ " & Hex(entries(k).Offset_End) & ".hex ]")
                         End If
                     End If
                 Next
@@ -433,17 +429,17 @@ Partial Public Class Form1
 
     Private Function ConvertVKP(ByVal file_path As String, ByVal vkp_name As String, ByVal plus0 As Boolean) As String
         Try
-            Dim s3 As String, s4 As String, s2 As String, s1 As String
+            Dim offset As String, hex1 As String, hex2 As String, comment As String
             Dim i As Integer
             Dim m As Match
             Dim BlockOffsetCalculator As Boolean
             Dim BlockOffsetStart As String = ""
             Dim strb As New StringBuilder()
-            Dim test As String = GetStringFromFile(file_path)
+            Dim contents As String = GetStringFromFile(file_path)
             Dim lines() As String
             ' Lines are split on CR LF or on a bare LF.
-            lines = Split(test.Replace(vbCrLf, vbLf), vbLf)
-            Dim i1, i2, i3 As Long
+            lines = Split(contents.Replace(vbCrLf, vbLf), vbLf)
+            Dim hexoff, strhex, equal_address As Long
             BlockOffsetCalculator = False
             For i = 0 To lines.GetUpperBound(0)
                 ' The first "+<hex digits>" line gives the starting base, because of Exit For. The
@@ -474,27 +470,27 @@ Partial Public Class Form1
                     m = System.Text.RegularExpressions.Regex.Match(lines(i), "\A\s*(?<offset>\w+):\s*(?<hex1>\w+)\s+(?<hex2>\w+)\s*;*(?<comment>.*)")
                     If m.Success Then
 
-                        s1 = m.Groups("offset").Value
-                        s2 = m.Groups("hex1").Value
-                        s3 = m.Groups("hex2").Value
-                        s4 = m.Groups("comment").Value
+                        offset = m.Groups("offset").Value
+                        hex1 = m.Groups("hex1").Value
+                        hex2 = m.Groups("hex2").Value
+                        comment = m.Groups("comment").Value
                         ' With a "+N" base present, offsets are rewritten as absolute. For
                         ' example, base "+100000" and line "1A0: AA 00" give "1001A0: AA 00". The
                         ' "+N" line itself matches neither pattern below and is not written out.
                         If BlockOffsetCalculator Then
-                            i1 = CLng("&H" + BlockOffsetStart)
-                            i2 = CLng("&H" + s1)
-                            i3 = i1 + i2
-                            If s4.Trim = "" Then
-                                strb.AppendLine(Hex(i3) & ": " & s2 & " " & s3)
+                            hexoff = CLng("&H" + BlockOffsetStart)
+                            strhex = CLng("&H" + offset)
+                            equal_address = hexoff + strhex
+                            If comment.Trim = "" Then
+                                strb.AppendLine(Hex(equal_address) & ": " & hex1 & " " & hex2)
                             Else
-                                strb.AppendLine(Hex(i3) & ": " & s2 & " " & s3 & " ;" & s4)
+                                strb.AppendLine(Hex(equal_address) & ": " & hex1 & " " & hex2 & " ;" & comment)
                             End If
                         Else
-                            If s4.Trim = "" Then
-                                strb.AppendLine(s1 & ": " & s2 & " " & s3)
+                            If comment.Trim = "" Then
+                                strb.AppendLine(offset & ": " & hex1 & " " & hex2)
                             Else
-                                strb.AppendLine(s1 & ": " & s2 & " " & s3 & " ;" & s4)
+                                strb.AppendLine(offset & ": " & hex1 & " " & hex2 & " ;" & comment)
                             End If
                         End If
                     Else

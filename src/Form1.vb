@@ -71,22 +71,22 @@ Partial Public Class Form1
     Private Sub ButVKPCompile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButVKPCompile.Click
         Dim sb As StringBuilder = New StringBuilder
         Dim i As Integer
-        Dim remove_epOff As Boolean = False
+        Dim plus0 As Boolean = False
 
         txtAll.Text = ""
         logit("combining started: ")
         Try
             If LBox.Items.Count <> 0 Then
                 If LBox.CheckedItems.Count <> 0 Then
-                    ' The first checked file is converted with remove_epOff False. Every later one
+                    ' The first checked file is converted with plus0 False. Every later one
                     ' gets True, and the flag never resets within the loop.
                     For i = 0 To LBox.CheckedItems.Count - 1 Step 1
                         If Not i = 0 Then
-                            remove_epOff = True
+                            plus0 = True
                         End If
 
 
-                        sb.Append(ConvertVKP(txtVKPPath.Text & "\" & LBox.CheckedItems(i).ToString, LBox.CheckedItems(i).ToString, remove_epOff))
+                        sb.Append(ConvertVKP(txtVKPPath.Text & "\" & LBox.CheckedItems(i).ToString, LBox.CheckedItems(i).ToString, plus0))
                         logit("combined: " & txtVKPPath.Text & "\" & LBox.CheckedItems(i).ToString)
                     Next
                     txtAll.Text = sb.ToString
@@ -182,7 +182,7 @@ Partial Public Class Form1
     Private Sub txtAll_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles txtAll.DragDrop
         Dim file() As String
         Dim i As Integer
-        Dim remove_epOff As Boolean = False
+        Dim plus0 As Boolean = False
         Dim sb As StringBuilder = New StringBuilder
 
         Try
@@ -190,16 +190,16 @@ Partial Public Class Form1
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 file = (e.Data.GetData(DataFormats.FileDrop))
                 logit("combining started: ")
-                ' Every accepted file after the first one is converted with remove_epOff True;
+                ' Every accepted file after the first one is converted with plus0 True;
                 ' rejected files do not count.
                 For i = 0 To file.GetUpperBound(0)
                     ' This is a case-sensitive suffix check with no dot, so "x.VKP" is rejected
                     ' and any name ending in "vkp" is accepted.
                     If file(i).EndsWith("vkp") Then
                         If sb.Length <> 0 Then
-                            remove_epOff = True
+                            plus0 = True
                         End If
-                        sb.Append(ConvertVKP(file(i), "", remove_epOff))
+                        sb.Append(ConvertVKP(file(i), "", plus0))
                         logit("combined: " & file(i))
                     Else
                         MessageBox.Show("this is not a vkp file")
@@ -218,16 +218,16 @@ Partial Public Class Form1
 
     End Sub
     Private Sub ButReversePatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButReversePatch.Click
-        Dim vkpstring, offset, hex1, hex2, comment As String
+        Dim BlockOffsetStart, offset, hex1, hex2, comment As String
         Dim i As Integer
-        Dim final, comments As StringBuilder
-        final = New StringBuilder
-        comments = New StringBuilder
+        Dim original, reversed As StringBuilder
+        original = New StringBuilder
+        reversed = New StringBuilder
         Dim vkpline() As String
         Try
             vkpline = Split(txtCurrent.Text.Replace(vbCrLf, vbLf), vbLf)
 
-            Dim add_epoff As Boolean = False
+            Dim BlockOffsetCalculator As Boolean = False
 
 
             For j As Integer = 0 To vkpline.GetUpperBound(0)
@@ -236,30 +236,30 @@ Partial Public Class Form1
                 ' for the lines below.
                 Dim m As Match = Regex.Match(vkpline(j), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
                 If m.Success Then
-                    add_epoff = True
-                    vkpstring = m.Groups("offset").Value()
+                    BlockOffsetCalculator = True
+                    BlockOffsetStart = m.Groups("offset").Value()
                     Exit For
                 End If
             Next
             ' The name is that of the patch selected in the list, and none when nothing is
             ' selected.
             If chkAddPatchName.Checked Then
-                comments.AppendLine(";" & LBox.SelectedItem)
+                reversed.AppendLine(";" & LBox.SelectedItem)
             End If
             If chkPlus0.Checked = True And Not i = 0 Then
-                comments.AppendLine("+0")
+                reversed.AppendLine("+0")
             End If
 
-            ' Every source line, blank ones included, is copied commented out into final before
+            ' Every source line, blank ones included, is copied commented out into original before
             ' any filtering. The original section therefore stays complete even when blanks or
             ' comments are removed from the reversed part.
             For j As Integer = 0 To vkpline.GetUpperBound(0)
-                final.AppendLine(";" & vkpline(j))
+                original.AppendLine(";" & vkpline(j))
                 If vkpline(j).Trim = "" Then
                     If chkRemoveBlankLines.Checked Then
                         Continue For
                     Else
-                        comments.AppendLine("")
+                        reversed.AppendLine("")
                         Continue For
                     End If
                 End If
@@ -274,7 +274,7 @@ Partial Public Class Form1
                     hex2 = m.Groups("hex2").Value()
                     comment = m.Groups("comment").Value()
 
-                    If add_epoff Then
+                    If BlockOffsetCalculator Then
                         Dim hexoff As Long
                         Dim strhex As Long
                         Dim equal_address As Long
@@ -282,7 +282,7 @@ Partial Public Class Form1
                         ' Both values are parsed as hex. For example, base "+2000" and line "10:
                         ' AA BB ;x" give 0x2000 + 0x10 = 0x2010, written as "2010: BB AA ;x".
                         ' Hex() prints uppercase digits with no leading zeros.
-                        hexoff = CLng("&H" & vkpstring)
+                        hexoff = CLng("&H" & BlockOffsetStart)
                         strhex = CLng("&H" & offset)
 
                         ' With a base offset present, each address is written as an absolute
@@ -290,16 +290,16 @@ Partial Public Class Form1
                         ' the reversed part.
                         equal_address = hexoff + strhex
                         If comment.Trim = "" Then
-                            comments.AppendLine(Hex(equal_address) & ": " & hex2 & " " & hex1)
+                            reversed.AppendLine(Hex(equal_address) & ": " & hex2 & " " & hex1)
                         Else
-                            comments.AppendLine(Hex(equal_address) & ": " & hex2 & " " & hex1 & " ;" & comment)
+                            reversed.AppendLine(Hex(equal_address) & ": " & hex2 & " " & hex1 & " ;" & comment)
                         End If
 
                     Else
                         If comment.Trim = "" Then
-                            comments.AppendLine(offset & ": " & hex2 & " " & hex1)
+                            reversed.AppendLine(offset & ": " & hex2 & " " & hex1)
                         Else
-                            comments.AppendLine(offset & ": " & hex2 & " " & hex1 & " ;" & comment)
+                            reversed.AppendLine(offset & ": " & hex2 & " " & hex1 & " ;" & comment)
                         End If
 
                     End If
@@ -308,24 +308,24 @@ Partial Public Class Form1
                     ' Lines that are neither patch lines, comments nor blank, including the "+"
                     ' offset line, are not copied to the reversed output. A "+" line sets the base.
                     m = Regex.Match(vkpline(j), "\A\+(?<offset>[\dA-Fa-f]+)\s*;*")
-                    If m.Success Then vkpstring = m.Groups("offset").Value
+                    If m.Success Then BlockOffsetStart = m.Groups("offset").Value
                     m = Regex.Match(vkpline(j), "\A\s*;\s*(?<comment>.*)")
                     If m.Success Then
                         If chkRemoveComments.Checked Then
                             Continue For
                         Else
-                            comments.AppendLine(";" & m.Groups("comment").Value)
+                            reversed.AppendLine(";" & m.Groups("comment").Value)
                         End If
                     End If
                 End If
 
             Next
-            comments.AppendLine("")
+            reversed.AppendLine("")
 
 
             ' The reversed patch comes first, followed by the whole original patch as comments
             ' under a marker line. AppendLine's platform newline is turned into the patches' CR LF.
-            txtCurrent.Text = comments.Replace(Environment.NewLine, vbCrLf).ToString & vbCrLf & ";Orginal Patch" & vbCrLf & final.Replace(Environment.NewLine, vbCrLf).ToString
+            txtCurrent.Text = reversed.Replace(Environment.NewLine, vbCrLf).ToString & vbCrLf & ";Orginal Patch" & vbCrLf & original.Replace(Environment.NewLine, vbCrLf).ToString
             logit("reversing current patch")
         Catch ex As Exception
             MessageBox.Show("error")

@@ -21,7 +21,6 @@ Module ModMain
         Dim mIsize As Integer
         Dim mIndex As Integer
         Dim mSingleHex As String
-        Dim mIcount As Integer
         Dim mResult As String
         Dim mCounter As Integer
         Try
@@ -62,7 +61,6 @@ Module ModMain
         Dim iCount As Integer
         Dim iCount2 As Integer
         Dim aHex As String
-        Dim sTemp As String
         Try
             'Check for no input
             If sString = "" Then
@@ -118,7 +116,6 @@ Module ModMain
         Dim mIsize As Integer
         Dim mIndex As Integer
         Dim mSingleHex As String
-        Dim mIcount As Integer
         Dim mResult As String
         Dim mCounter As Integer
         Try
