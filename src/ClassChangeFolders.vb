@@ -59,9 +59,8 @@ Public Class Folders
             Dim Fld As New Folder
             Fld.Name = Name
             Fld.Hex = Hex
-            Fld.m_Offsets = New List(Of String)
-            ' The fresh list is replaced at once. The folder keeps the caller's list itself, so
-            ' later changes to that list show up in the folder, and Nothing is stored as Nothing.
+            ' The folder keeps the caller's list itself, so later changes to that list show up in
+            ' the folder, and Nothing is stored as Nothing.
             Fld.m_Offsets = Offsets
             Fld.Comments = Comments
             Fld.Depends_on = depends_on

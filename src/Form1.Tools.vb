@@ -222,8 +222,7 @@ Partial Public Class Form1
         If loc <> -1 Then
             strcount = Line.Length
             strcount = strcount - (loc + 1)
-            Dim sString As String = Line.Substring(loc + 1, strcount)
-            Return sString
+            Return Line.Substring(loc + 1, strcount)
         Else
             Return Line
         End If
